@@ -6,7 +6,9 @@ Imports System.Windows
 ''' </summary>
 Public Class Brenweitenrechner
 
-    Private Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal milliseconds As Long)
+    Private Sub Sleep(ByVal milliseconds As Long)
+        System.Threading.Thread.Sleep(milliseconds)
+    End Sub
 
     Private Sub rechner_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Blocks the UI thread for 2.5 s inside Load, so the window first appears only after this
