@@ -2,11 +2,39 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Raises a control's protected events as a user or the timer would.</summary>
+''' <summary>Drives the program's forms as a user or the timer would.</summary>
 Friend Module FormHelper
 
+    ''' <summary>Raises a control's protected event, such as Click or Tick.</summary>
     Friend Sub Raise(ByVal target As Object, ByVal eventName As String, ByVal args As EventArgs)
         target.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
+    End Sub
+
+    ''' <summary>
+    ''' Shows the form in a message loop of its own, as the program runs it, and takes one step on
+    ''' each tick so that what a step sends is handled before the next; then closes it. A failed
+    ''' step ends the loop and is thrown here.
+    ''' </summary>
+    Friend Sub RunSteps(ByVal form As Form, ByVal ParamArray steps() As Action)
+        Dim failure As Exception = Nothing
+        Dim nextStep = 0
+        Using timer As New Timer() With {.Interval = 200}
+            AddHandler timer.Tick,
+                Sub()
+                    Try
+                        If nextStep = steps.Length Then Throw New OperationCanceledException()
+                        steps(nextStep)()
+                        nextStep += 1
+                    Catch ex As Exception
+                        If TypeOf ex IsNot OperationCanceledException Then failure = ex
+                        timer.Stop()
+                        form.Close()
+                    End Try
+                End Sub
+            AddHandler form.Shown, Sub() timer.Start()
+            Application.Run(form)
+        End Using
+        If failure IsNot Nothing Then Throw failure
     End Sub
 
 End Module
