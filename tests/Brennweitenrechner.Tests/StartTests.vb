@@ -29,11 +29,15 @@ Public Class StartTests
         program.SetApartmentState(Threading.ApartmentState.STA)
         program.Start()
         ' The splash is open while the main form loads; it is read from here, as its thread is busy.
+        ' The program's thread may add a form while this one looks, so a failed look is tried again.
         Dim watch = Diagnostics.Stopwatch.StartNew()
         Do Until program.Join(50)
             Assert.True(watch.Elapsed.TotalSeconds < 60, "the main window did not close")
-            Dim splash = Application.OpenForms.OfType(Of SplashScreen)().FirstOrDefault()
-            If splash IsNot Nothing Then splashVersion = splash.LabelVersion.Text
+            Try
+                Dim splash = Application.OpenForms.OfType(Of SplashScreen)().FirstOrDefault()
+                If splash IsNot Nothing Then splashVersion = splash.LabelVersion.Text
+            Catch ex As InvalidOperationException
+            End Try
         Loop
         Assert.Null(failure)
         Assert.Equal("Version 2.00", splashVersion)
