@@ -22,14 +22,16 @@ Friend Module FormHelper
             AddHandler timer.Tick,
                 Sub()
                     Try
-                        If nextStep = steps.Length Then Throw New OperationCanceledException()
-                        steps(nextStep)()
-                        nextStep += 1
+                        If nextStep < steps.Length Then
+                            steps(nextStep)()
+                            nextStep += 1
+                            Return
+                        End If
                     Catch ex As Exception
-                        If TypeOf ex IsNot OperationCanceledException Then failure = ex
-                        timer.Stop()
-                        form.Close()
+                        failure = ex
                     End Try
+                    timer.Stop()
+                    form.Close()
                 End Sub
             AddHandler form.Shown, Sub() timer.Start()
             Application.Run(form)
