@@ -45,11 +45,14 @@ Public Class Brenweitenrechner
 
 
     ''' <summary>
-    ''' A minimized window loses its taskbar button and is reached through the tray instead.
+    ''' A minimized window loses its taskbar button and goes to the tray, as the tray button sends it.
     ''' </summary>
     Private Sub rechner_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         'Wenn unten links das Minimeren geklickt wird soll das Form im Tray verschwinden
-        If Me.WindowState = FormWindowState.Minimized Then Me.ShowInTaskbar = False
+        If Me.WindowState = FormWindowState.Minimized Then
+            Me.ShowInTaskbar = False
+            gotray_Click(sender, e)
+        End If
 
     End Sub
     'Mauseffekte Symbole oben links
@@ -82,6 +85,7 @@ Public Class Brenweitenrechner
             ' The icon is hidden before Show, so only one of window and icon is visible at a time.
             Me.trayicon.Visible = False
             Me.Show()
+            Me.WindowState = FormWindowState.Normal
         End If
     End Sub
 

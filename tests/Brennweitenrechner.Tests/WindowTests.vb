@@ -22,7 +22,7 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub TrayButtonHidesTheWindowAndTheIconBringsItBack()
+    Public Sub TrayButtonAndMinimizeHideTheWindowAndTheIconBringsItBack()
         Using main As New Brenweitenrechner()
             main.Show()
             Raise(main.but_gotray, "Click", EventArgs.Empty)
@@ -31,6 +31,17 @@ Public Class WindowTests
             Raise(main.trayicon, "Click", EventArgs.Empty)
             Assert.True(main.Visible)
             Assert.False(main.trayicon.Visible)
+            ' The window manager answers a minimize in its own time.
+            main.WindowState = FormWindowState.Minimized
+            Dim watch = Diagnostics.Stopwatch.StartNew()
+            Do While main.Visible AndAlso watch.Elapsed.TotalSeconds < 5
+                Application.DoEvents()
+            Loop
+            Assert.False(main.Visible)
+            Assert.True(main.trayicon.Visible)
+            Raise(main.trayicon, "Click", EventArgs.Empty)
+            Assert.True(main.Visible)
+            Assert.Equal(FormWindowState.Normal, main.WindowState)
         End Using
     End Sub
 
