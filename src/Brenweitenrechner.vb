@@ -228,8 +228,8 @@ Public Class Brenweitenrechner
         Else
 
             'Sensorgröße berücksichtigen
-            Dim w8b As Double
-            Dim h6b As Double
+            Dim sensorbreiteb As Double
+            Dim sensorhoeheb As Double
             ' One radio in each sensor group is always checked (1/3'' by default), so the width
             ' and height are always set. If none were checked, both would stay 0, the focal length
             ' would be 0, and the tab would show the "nicht möglich" message.
@@ -238,28 +238,28 @@ Public Class Brenweitenrechner
                 ' 8.8 and 6.6 mm only where the comma is the decimal separator. The same holds for
                 ' every "x,y" literal below, including the "0,19" limit, and for the conversion of
                 ' the text boxes.
-                w8b = "8,8"
-                h6b = "6,6"
+                sensorbreiteb = "8,8"
+                sensorhoeheb = "6,6"
                 sensorinfob.Text = " Berechnung für 2/3'' Sensor "
             ElseIf zoll_1_2b.Checked Then
-                w8b = "6,4"
-                h6b = "4,8"
+                sensorbreiteb = "6,4"
+                sensorhoeheb = "4,8"
                 sensorinfob.Text = " Berechnung für 1/2'' Sensor "
             ElseIf zoll_1_3b.Checked Then
-                w8b = "4,8"
-                h6b = "3,6"
+                sensorbreiteb = "4,8"
+                sensorhoeheb = "3,6"
                 sensorinfob.Text = " Berechnung für 1/3'' Sensor "
             ElseIf zoll_1_4b.Checked Then
-                w8b = "3,2"
-                h6b = "2,4"
+                sensorbreiteb = "3,2"
+                sensorhoeheb = "2,4"
                 sensorinfob.Text = " Berechnung für 1/4'' Sensor "
             ElseIf zoll_1_6b.Checked Then
-                w8b = "2,5"
-                h6b = "1,8"
+                sensorbreiteb = "2,5"
+                sensorhoeheb = "1,8"
                 sensorinfob.Text = " Berechnung für 1/6'' Sensor "
             ElseIf zoll_1_8b.Checked Then
-                w8b = "1,6"
-                h6b = "1,2"
+                sensorbreiteb = "1,6"
+                sensorhoeheb = "1,2"
                 sensorinfob.Text = " Berechnung für 1/8'' Sensor "
             End If
 
@@ -268,7 +268,7 @@ Public Class Brenweitenrechner
             ' their ratio has no unit and the result is in mm. Example for 1/3'': 10 m × 4.8 / 4 m
             ' = 12 mm. A width of 0 divides a Double by zero and gives Infinity rather than an
             ' error.
-            ergebnisB = Math.Round(entfernungb.Text * w8b / breiteb.Text, 2)
+            ergebnisB = Math.Round(entfernungb.Text * sensorbreiteb / breiteb.Text, 2)
             'Prüfen ob eine Brennweite möglich ist!
             If ergebnisB < "0,19" Then
                 ' Results below 0.19 mm are rejected before any sketch label is written, so the
@@ -283,7 +283,7 @@ Public Class Brenweitenrechner
             ' Visible height = distance × sensor height / focal length. Example: 10 m × 3.6 / 12
             ' mm = 3 m. This uses the already rounded focal length, so it can differ slightly from
             ' an unrounded calculation.
-            visualhoeheb.Text = Math.Round((entfernungb.Text * h6b) / ergebnisB, 2) & " m"
+            visualhoeheb.Text = Math.Round((entfernungb.Text * sensorhoeheb) / ergebnisB, 2) & " m"
             visualentfb.Text = " " & entfernungb.Text & " m "
         End If
         If entfernungh.Text = "." Then
@@ -358,31 +358,31 @@ Public Class Brenweitenrechner
         Else
 
             'Sensorgröße berüksichtigen
-            Dim w8h As Double
-            Dim h6h As Double
+            Dim sensorbreiteh As Double
+            Dim sensorhoeheh As Double
             If zoll_2_3h.Checked = True Then
-                w8h = "8,8"
-                h6h = "6,6"
+                sensorbreiteh = "8,8"
+                sensorhoeheh = "6,6"
                 sensorinfoh.Text = " Berechnung für 2/3'' Sensor "
             ElseIf zoll_1_2h.Checked Then
-                w8h = "6,4"
-                h6h = "4,8"
+                sensorbreiteh = "6,4"
+                sensorhoeheh = "4,8"
                 sensorinfoh.Text = " Berechnung für 1/2'' Sensor "
             ElseIf zoll_1_3h.Checked Then
-                w8h = "4,8"
-                h6h = "3,6"
+                sensorbreiteh = "4,8"
+                sensorhoeheh = "3,6"
                 sensorinfoh.Text = " Berechnung für 1/3'' Sensor "
             ElseIf zoll_1_4h.Checked Then
-                w8h = "3,2"
-                h6h = "2,4"
+                sensorbreiteh = "3,2"
+                sensorhoeheh = "2,4"
                 sensorinfoh.Text = " Berechnung für 1/4'' Sensor "
             ElseIf zoll_1_6h.Checked Then
-                w8h = "2,5"
-                h6h = "1,8"
+                sensorbreiteh = "2,5"
+                sensorhoeheh = "1,8"
                 sensorinfoh.Text = " Berechnung für 1/6'' Sensor "
             ElseIf zoll_1_8h.Checked Then
-                w8h = "1,6"
-                h6h = "1,2"
+                sensorbreiteh = "1,6"
+                sensorhoeheh = "1,2"
                 sensorinfoh.Text = " Berechnung für 1/8'' Sensor "
             End If
 
@@ -392,7 +392,7 @@ Public Class Brenweitenrechner
             Dim ergebnisH As Double
             ' Same as the width tab, but using the sensor height. Example for 1/3'': 10 m × 3.6 /
             ' 3 m = 12 mm.
-            ergebnisH = Math.Round(entfernungh.Text * h6h / hoeheh.Text, 2)
+            ergebnisH = Math.Round(entfernungh.Text * sensorhoeheh / hoeheh.Text, 2)
             'Prüfen ob eine Brennweite möglich ist!
             If ergebnisH < "0,19" Then
                 brennweiteh.Text = " Mit dieser Sensorgröße " & vbNewLine & "nicht möglich! "
@@ -404,7 +404,7 @@ Public Class Brenweitenrechner
             visualhoeheh.Text = " " & hoeheh.Text & " m "
             ' Visible width = distance × sensor width / focal length. Example: 10 m × 4.8 / 12 mm
             ' = 4 m.
-            visualbreiteh.Text = "" & Math.Round((entfernungh.Text * w8h) / ergebnisH, 2) & " m"
+            visualbreiteh.Text = "" & Math.Round((entfernungh.Text * sensorbreiteh) / ergebnisH, 2) & " m"
             visualentfh.Text = " " & entfernungh.Text & " m "
         End If
 
