@@ -156,9 +156,7 @@ Public Class Brenweitenrechner
         End If
 
         'Es dürfen keine Punkte oder KommaKommtas eingegeben werden
-        Dim intpos As Object
-        intpos = InStr(1, entfernungb.Text, ".")
-        If intpos > 0 Then
+        If InStr(1, entfernungb.Text, ".") > 0 Then
             ' A typed "." becomes ",", so the numeric keypad works with a comma culture. The caret
             ' is moved to the end because assigning Text puts it back at the start, and further
             ' typing would otherwise go in front.
@@ -168,9 +166,7 @@ Public Class Brenweitenrechner
         End If
 
         ' Es dürfen keienMinus eingegeben werden
-        Dim minus2 As Object
-        minus2 = InStr(1, entfernungb.Text, "-")
-        If minus2 > 0 Then
+        If InStr(1, entfernungb.Text, "-") > 0 Then
             ' Signs are stripped, so the values are never negative. Zero is still possible.
             entfernungb.Text = Replace(entfernungb.Text, "-", "", 1, -1)
             entfernungb.SelectionStart = entfernungb.Text.Length
@@ -178,9 +174,7 @@ Public Class Brenweitenrechner
         End If
 
         'Es dürfen keine Pluszeichen folgen
-        Dim plus2 As Object
-        plus2 = InStr(1, entfernungb.Text, "+")
-        If plus2 > 0 Then
+        If InStr(1, entfernungb.Text, "+") > 0 Then
             entfernungb.Text = Replace(entfernungb.Text, "+", "", 1, -1)
             entfernungb.SelectionStart = entfernungb.Text.Length
 
@@ -189,27 +183,21 @@ Public Class Brenweitenrechner
 
         ' beim Adapter breite
         'Es dürfen keine Punkte oder Kommas eingegeben werden
-        Dim intposb As Object
-        intposb = InStr(1, breiteb.Text, ".")
-        If intposb > 0 Then
+        If InStr(1, breiteb.Text, ".") > 0 Then
             breiteb.Text = Replace(breiteb.Text, ".", ",", 1, -1)
             breiteb.SelectionStart = breiteb.Text.Length
 
         End If
 
         ' Es dürfen keienMinus eingegeben werden
-        Dim minusb As Object
-        minusb = InStr(1, breiteb.Text, "-")
-        If minusb > 0 Then
+        If InStr(1, breiteb.Text, "-") > 0 Then
             breiteb.Text = Replace(breiteb.Text, "-", "", 1, -1)
             breiteb.SelectionStart = breiteb.Text.Length
 
         End If
 
         'Es dürfen keine Pluszeichen folgen
-        Dim plusb As Object
-        plusb = InStr(1, breiteb.Text, "+")
-        If plusb > 0 Then
+        If InStr(1, breiteb.Text, "+") > 0 Then
             breiteb.Text = Replace(breiteb.Text, "+", "", 1, -1)
             breiteb.SelectionStart = breiteb.Text.Length
 
@@ -293,26 +281,20 @@ Public Class Brenweitenrechner
             hoeheh.SelectionStart = hoeheh.Text.Length
         End If
 
-        Dim intpos1 As Object
-        intpos1 = InStr(1, entfernungh.Text, ".")
-        If intpos1 > 0 Then
+        If InStr(1, entfernungh.Text, ".") > 0 Then
             entfernungh.Text = Replace(entfernungh.Text, ".", ",", 1, -1)
             entfernungh.SelectionStart = entfernungh.Text.Length
 
         End If
 
-        Dim minus3 As Object
-        minus3 = InStr(1, entfernungh.Text, "-")
-        If minus3 > 0 Then
+        If InStr(1, entfernungh.Text, "-") > 0 Then
             entfernungh.Text = Replace(entfernungh.Text, "-", "", 1, -1)
             entfernungh.SelectionStart = entfernungh.Text.Length
 
         End If
 
 
-        Dim plus3 As Object
-        plus3 = InStr(1, entfernungh.Text, "+")
-        If plus3 > 0 Then
+        If InStr(1, entfernungh.Text, "+") > 0 Then
             entfernungh.Text = Replace(entfernungh.Text, "+", "", 1, -1)
             entfernungh.SelectionStart = entfernungh.Text.Length
 
@@ -321,25 +303,19 @@ Public Class Brenweitenrechner
 
         ' beim Adapterhöhe
 
-        Dim intpos2 As Object
-        intpos2 = InStr(1, hoeheh.Text, ".")
-        If intpos2 > 0 Then
+        If InStr(1, hoeheh.Text, ".") > 0 Then
             hoeheh.Text = Replace(hoeheh.Text, ".", ",", 1, -1)
             hoeheh.SelectionStart = hoeheh.Text.Length
 
         End If
 
-        Dim minus4 As Object
-        minus4 = InStr(1, hoeheh.Text, "-")
-        If minus4 > 0 Then
+        If InStr(1, hoeheh.Text, "-") > 0 Then
             hoeheh.Text = Replace(hoeheh.Text, "-", "", 1, -1)
             hoeheh.SelectionStart = hoeheh.Text.Length
 
         End If
 
-        Dim plus4 As Object
-        plus4 = InStr(1, hoeheh.Text, "+")
-        If plus4 > 0 Then
+        If InStr(1, hoeheh.Text, "+") > 0 Then
             hoeheh.Text = Replace(hoeheh.Text, "+", "", 1, -1)
             hoeheh.SelectionStart = hoeheh.Text.Length
 
@@ -409,12 +385,6 @@ Public Class Brenweitenrechner
         End If
 
         'Rechnen im Prüfungsrecher
-        Dim intpos3 As Object
-        Dim minus5 As Object
-        Dim plus5 As Object
-        Dim intpos4 As Object
-        Dim minus6 As Object
-        Dim plus6 As Object
         ' Eingaben auf Text prüfen
 
         ' ein Punkt kann nicht eingegeben werden
@@ -429,8 +399,7 @@ Public Class Brenweitenrechner
         'Bw Box prüfen
         '--------------
         'Es dürfen keine Punkte oder Kommas eingegeben werden
-        intpos3 = InStr(1, bwbw.Text, ".")
-        If intpos3 > 0 Then
+        If InStr(1, bwbw.Text, ".") > 0 Then
             bwbw.Text = Replace(bwbw.Text, ".", ",", 1, -1)
             bwbw.SelectionStart = bwbw.Text.Length
 
@@ -438,8 +407,7 @@ Public Class Brenweitenrechner
         End If
 
         ' Es dürfen keienMinus eingegeben werden
-        minus5 = InStr(1, bwbw.Text, "-")
-        If minus5 > 0 Then
+        If InStr(1, bwbw.Text, "-") > 0 Then
             bwbw.Text = Replace(bwbw.Text, "-", "", 1, -1)
             bwbw.SelectionStart = bwbw.Text.Length
 
@@ -447,8 +415,7 @@ Public Class Brenweitenrechner
         End If
 
         'Es dürfen keine Pluszeichen folgen
-        plus5 = InStr(1, bwbw.Text, "+")
-        If plus5 > 0 Then
+        If InStr(1, bwbw.Text, "+") > 0 Then
             bwbw.Text = Replace(bwbw.Text, "+", "", 1, -1)
             bwbw.SelectionStart = bwbw.Text.Length
 
@@ -459,16 +426,14 @@ Public Class Brenweitenrechner
         'wert Box prüfen
         '-----------------
         'Es dürfen keine Punkte oder Kommas eingegeben werden
-        intpos4 = InStr(1, wertbw.Text, ".")
-        If intpos4 > 0 Then
+        If InStr(1, wertbw.Text, ".") > 0 Then
             wertbw.Text = Replace(wertbw.Text, ".", ",", 1, -1)
             wertbw.SelectionStart = wertbw.Text.Length
 
         End If
 
         ' Es dürfen keienMinus eingegeben werden
-        minus6 = InStr(1, wertbw.Text, "-")
-        If minus6 > 0 Then
+        If InStr(1, wertbw.Text, "-") > 0 Then
             wertbw.Text = Replace(wertbw.Text, "-", "", 1, -1)
             wertbw.SelectionStart = wertbw.Text.Length
 
@@ -476,8 +441,7 @@ Public Class Brenweitenrechner
         End If
 
         'Es dürfen keine Pluszeichen folgen
-        plus6 = InStr(1, wertbw.Text, "+")
-        If plus6 > 0 Then
+        If InStr(1, wertbw.Text, "+") > 0 Then
             wertbw.Text = Replace(wertbw.Text, "+", "", 1, -1)
             wertbw.SelectionStart = wertbw.Text.Length
 
