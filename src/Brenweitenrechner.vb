@@ -155,7 +155,7 @@ Public Class Brenweitenrechner
             breiteb.SelectionStart = breiteb.Text.Length
         End If
 
-        'Es dürfen keine Punkte oder KommaKommtas eingegeben werden
+        'Es dürfen keine Punkte oder Kommas eingegeben werden
         If InStr(1, entfernungb.Text, ".") > 0 Then
             ' A typed "." becomes ",", so the numeric keypad works with a comma culture. The caret
             ' is moved to the end because assigning Text puts it back at the start, and further
